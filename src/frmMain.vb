@@ -5,9 +5,14 @@ Public Class frmMain
         Dim counter As Integer = 0                    'it is necessary to initialize a counter variable
         Dim dblTotal As Double                        'declare the total amount variable, it starts with the amount deposited 
         Dim dblInterestRate As Double                 ' declare the interest rate variable
-        ' Text that is not a number throws when converted.
-        dblTotal = txtAmount.Text                     ' get the amount deposited from the text box  
-        dblInterestRate = txtInterestRate.Text        'get the interest rate from the text field
+        ' Text that is not a number can't be converted, so it gets the same message as a zero.
+        Try
+            dblTotal = txtAmount.Text                     ' get the amount deposited from the text box  
+            dblInterestRate = txtInterestRate.Text        'get the interest rate from the text field
+        Catch ex As InvalidCastException
+            txtYears.Text = "Enter an amount and an interest rate greater than zero"
+            Exit Sub
+        End Try
 
         ' A zero or negative amount or rate would never reach a million, so the loop would never
         ' end. An amount already at a million passes this check and reports 0 years.

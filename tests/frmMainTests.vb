@@ -22,6 +22,7 @@ Public Class frmMainTests
     <Theory>
     <InlineData("-1", "0.1", "Enter an amount and an interest rate greater than zero")>
     <InlineData("500000", "0", "Enter an amount and an interest rate greater than zero")>
+    <InlineData("", "0.1", "Enter an amount and an interest rate greater than zero")>
     <InlineData("1000000", "0", "In 0 years you will have a million dollars")>
     Public Sub ChecksTheAmountAndRateBeforeTheLoop(amount As String, rate As String, expected As String)
         Assert.Equal(expected, Calculate(amount, rate))
